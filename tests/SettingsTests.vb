@@ -1,3 +1,4 @@
+' My.Application is one per thread, and My.Settings saves through the first one: keep the tests on one thread.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True, MaxParallelThreads:=1)>
 
 Public Class SettingsTests
